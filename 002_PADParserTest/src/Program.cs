@@ -1,0 +1,13 @@
+using System;
+
+namespace PADParserTest
+{
+	static class Program
+	{
+		[STAThread]
+		static void Main()
+		{
+			System.Windows.Forms.Application.Run(new frmMain());
+		}
+	}
+}
