@@ -137,7 +137,11 @@ Public Class PADManager
             Dim tempDesc As System.Xml.XmlElement = doc.CreateElement(desc.Language)
             mainDesNode.AppendChild(tempDesc)
 
-            Dim des As System.Xml.XmlElement = doc.CreateElement("Char_Desc_45")
+            Dim des As System.Xml.XmlElement = doc.CreateElement("Keywords")
+            des.InnerText = desc.Keywords
+            tempDesc.AppendChild(des)
+
+            des = doc.CreateElement("Char_Desc_45")
             des.InnerText = desc.Description45
             tempDesc.AppendChild(des)
 
