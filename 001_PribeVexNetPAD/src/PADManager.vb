@@ -183,6 +183,7 @@ Public Class PADManager
         Dim w As New System.Net.WebClient
         Dim ms As New System.IO.MemoryStream()
         Dim b() As Byte = w.DownloadData(url)
+        w.Dispose()
         ms.Write(b, 0, b.Length)
         Load(ms)
         ms.Close()
@@ -191,9 +192,9 @@ Public Class PADManager
     ''' FileMode.Open throws if the file does not exist.
     ''' </summary>
     Public Sub Load(ByVal fileName As String)
-        Dim s As New System.IO.FileStream(fileName, System.IO.FileMode.Open)
-        Load(s)
-        s.Close()
+        Using s As New System.IO.FileStream(fileName, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+            Load(s)
+        End Using
     End Sub
     ''' <summary>
     ''' The stream must be seekable: it is read twice, once by the serializer and once as a plain

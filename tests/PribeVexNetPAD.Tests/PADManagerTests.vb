@@ -68,6 +68,13 @@ Public Class PADManagerTests
         Dim pad As New PADManager()
         pad.Load(SamplePath)
         AssertSample(pad)
+
+        ' A file that may only be read: root ignores the read-only mark, so another reader shares it for reading only.
+        Using reader As New FileStream(SamplePath, FileMode.Open, FileAccess.Read, FileShare.Read)
+            pad = New PADManager()
+            pad.Load(SamplePath)
+            AssertSample(pad)
+        End Using
     End Sub
 
     <Fact>
