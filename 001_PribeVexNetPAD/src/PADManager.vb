@@ -101,8 +101,7 @@ Public Class PADManager
     ''' Returns the full document as text, read back from the saved stream.
     ''' </summary>
     Public Function GetPAD() As String
-        ' The cast holds because GetPADStream always returns a MemoryStream.
-        Dim ms As System.IO.MemoryStream = CType(GetPADStream(), System.IO.MemoryStream)
+        Dim ms As System.IO.Stream = GetPADStream()
         Dim result As String
         Dim sr As System.IO.StreamReader = New System.IO.StreamReader(ms)
         ms.Position = 0
@@ -121,11 +120,9 @@ Public Class PADManager
         Dim doc As New System.Xml.XmlDocument
         Dim serializer As New System.Xml.Serialization.XmlSerializer(Me.GetType)
         serializer.Serialize(s, Me)
-        Dim reader As System.IO.StreamReader = New System.IO.StreamReader(s)
         ' Serialize leaves the position at the end; rewind before loading.
         s.Position = 0
         doc.Load(s)
-        reader.Close()
         s.Close()
         Dim mainDesNode As System.Xml.XmlElement = doc.SelectSingleNode("XML_DIZ_INFO/Program_Descriptions")
 
@@ -227,8 +224,7 @@ Public Class PADManager
         ' Every child except English is taken as a language name; missing text elements keep their
         ' empty defaults.
         For Each oDesc In mainDesNode.ChildNodes
-            If oDesc.Name.Equals("English") Then
-            Else
+            If Not oDesc.Name.Equals("English") Then
                 Dim desc As New ProgramDescription
                 desc.Language = oDesc.Name
                 'Keywords
