@@ -104,8 +104,7 @@ Public Class ExpireInfo
             ' The text parts are converted to integers here; empty or non-numeric parts make this
             ' throw, and an impossible date such as day "31" in month "02" throws
             ' ArgumentOutOfRangeException.
-            Dim d As New Date(ExpireYear, ExpireMonth, ExpireDay)
-            Return d
+            Return New Date(ExpireYear, ExpireMonth, ExpireDay)
         End Get
         Set(ByVal value As Date)
             ' Month and day are zero-padded to two digits, so March 7 is stored as "03" and "07";

@@ -163,8 +163,7 @@ Public Class ProgramInfo
             ' Reading this throws while any of the three parts is still the empty string left
             ' by the constructor, and also for a part that is not numeric or a month or day
             ' out of range. Assign ReleaseDate or all three strings before reading it.
-            Dim d As New DateTime(CInt(ReleaseYear), CInt(ReleaseMonth), CInt(ReleaseDay))
-            Return d
+            Return New DateTime(CInt(ReleaseYear), CInt(ReleaseMonth), CInt(ReleaseDay))
         End Get
         Set(ByVal value As Date)
             Me.ReleaseYear = CStr(value.Year)
