@@ -26,24 +26,24 @@ namespace PADParserTest
 			// Labels change only when the dialog returns OK; a cancelled pick leaves the previous
 			// file's values on screen.
 			if (dlgOpen.ShowDialog() == System.Windows.Forms.DialogResult.OK) {
-				PribeVex.Net.PAD.PADManager X = new PribeVex.Net.PAD.PADManager();
-				X.Load(dlgOpen.FileName);
+				PribeVex.Net.PAD.PADManager pad = new PribeVex.Net.PAD.PADManager();
+				pad.Load(dlgOpen.FileName);
 				// The two address lines are joined by one space, which is left trailing when the
 				// second is empty.
-				lblCompanyAddress.Text = X.CompanyInformation.Address1 + " " + X.CompanyInformation.Address2;
-				lblCompanyName.Text = X.CompanyInformation.CompanyName;
-				lblCompanyWebAddress.Text = X.CompanyInformation.WebSiteURL;
-				lblAuthorEmail.Text = X.CompanyInformation.ContactInformation.AuthorEmail;
-				lblAuthorFirstName.Text = X.CompanyInformation.ContactInformation.AuthorFirstName;
-				lblAuthorLastName.Text = X.CompanyInformation.ContactInformation.AuthorLastName;
-				lblProductName.Text = X.ProgramInformation.Name;
-				lblProductVersion.Text = X.ProgramInformation.Version;
+				lblCompanyAddress.Text = pad.CompanyInformation.Address1 + " " + pad.CompanyInformation.Address2;
+				lblCompanyName.Text = pad.CompanyInformation.CompanyName;
+				lblCompanyWebAddress.Text = pad.CompanyInformation.WebSiteURL;
+				lblAuthorEmail.Text = pad.CompanyInformation.ContactInformation.AuthorEmail;
+				lblAuthorFirstName.Text = pad.CompanyInformation.ContactInformation.AuthorFirstName;
+				lblAuthorLastName.Text = pad.CompanyInformation.ContactInformation.AuthorLastName;
+				lblProductName.Text = pad.ProgramInformation.Name;
+				lblProductVersion.Text = pad.ProgramInformation.Version;
 				// The long date format follows the current culture, so the same file shows
 				// differently on other systems.
-				lblReleaseDate.Text = X.ProgramInformation.ReleaseDate.ToLongDateString();
-				lblProductCost.Text = X.ProgramInformation.CostDollars;
-				lblProductType.Text = X.ProgramInformation.Type;
-				lblReleaseStatus.Text = X.ProgramInformation.ReleaseStatus;
+				lblReleaseDate.Text = pad.ProgramInformation.ReleaseDate.ToLongDateString();
+				lblProductCost.Text = pad.ProgramInformation.CostDollars;
+				lblProductType.Text = pad.ProgramInformation.Type;
+				lblReleaseStatus.Text = pad.ProgramInformation.ReleaseStatus;
 			}
 		}
 	}
